@@ -1,5 +1,3 @@
-Imports ClickForever
-
 ' Drives Form1 as the program builds it: shown, then its real buttons and timer.
 Public Class Form1Tests
     Implements IDisposable
