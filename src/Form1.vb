@@ -38,7 +38,7 @@ Public Class Form1
         End If
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles bClick.Click
+    Private Sub bClick_Click(sender As Object, e As EventArgs) Handles bClick.Click
 
         ' Each click earns 1 plus clickplus, e.g. 4 points after the 250-point upgrade.
         clickcount = clickcount + 1 + clickplus
