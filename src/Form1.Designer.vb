@@ -35,7 +35,7 @@ Partial Class Form1
         Me.l4 = New System.Windows.Forms.Label()
         Me.bPu04 = New System.Windows.Forms.Button()
         Me.llWeb = New System.Windows.Forms.LinkLabel()
-        Me.b5 = New System.Windows.Forms.Label()
+        Me.lWeb = New System.Windows.Forms.Label()
         Me.l5 = New System.Windows.Forms.Label()
         Me.bPu05 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -141,14 +141,14 @@ Partial Class Form1
         Me.llWeb.TabStop = True
         Me.llWeb.Text = "ZPG"
         '
-        'b5
+        'lWeb
         '
-        Me.b5.AutoSize = True
-        Me.b5.Location = New System.Drawing.Point(180, 239)
-        Me.b5.Name = "b5"
-        Me.b5.Size = New System.Drawing.Size(114, 13)
-        Me.b5.TabIndex = 10
-        Me.b5.Text = "Find more games here:"
+        Me.lWeb.AutoSize = True
+        Me.lWeb.Location = New System.Drawing.Point(180, 239)
+        Me.lWeb.Name = "lWeb"
+        Me.lWeb.Size = New System.Drawing.Size(114, 13)
+        Me.lWeb.TabIndex = 10
+        Me.lWeb.Text = "Find more games here:"
         '
         'l5
         '
@@ -187,7 +187,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.bPu05)
         Me.Controls.Add(Me.l5)
-        Me.Controls.Add(Me.b5)
+        Me.Controls.Add(Me.lWeb)
         Me.Controls.Add(Me.llWeb)
         Me.Controls.Add(Me.bPu04)
         Me.Controls.Add(Me.l4)
@@ -217,7 +217,7 @@ Partial Class Form1
     Friend WithEvents l4 As Label
     Friend WithEvents bPu04 As Button
     Friend WithEvents llWeb As LinkLabel
-    Friend WithEvents b5 As Label
+    Friend WithEvents lWeb As Label
     Friend WithEvents l5 As Label
     Friend WithEvents bPu05 As Button
     Friend WithEvents Label1 As Label
